@@ -335,8 +335,7 @@ Public Class Customers
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddCustomersRow(ByVal FirstName As String, ByVal LastName As String) As CustomersRow
             Dim rowCustomersRow As CustomersRow = CType(Me.NewRow,CustomersRow)
-            Dim columnValuesArray() As Object = New Object() {FirstName, LastName}
-            rowCustomersRow.ItemArray = columnValuesArray
+            rowCustomersRow.ItemArray = New Object() {FirstName, LastName}
             Me.Rows.Add(rowCustomersRow)
             Return rowCustomersRow
         End Function
